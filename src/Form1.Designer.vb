@@ -197,7 +197,7 @@ Partial Class Form1
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.btnSmaller, 0, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.trkZoom, 1, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.trkZoom, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.btnSaveImage, 1, 8)
         Me.TableLayoutPanel1.Controls.Add(Me.btnPaint, 0, 7)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 5)

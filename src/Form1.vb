@@ -39,6 +39,10 @@ Public Class Form1
             Next
         End If
 
+        ' Placeholder so ExchangePicSource and frmPictureViewer_Disposed can always dispose the
+        ' BackgroundImage without a null check, even when the form closes below.
+        DisplayControl.BackgroundImage = New Bitmap(1, 1)
+
         ' With no argument ImagePath is Nothing, which Visual Basic string comparison treats as
         ' equal to "". The form then closes before it is shown.
         If ImagePath = "" Then
@@ -59,9 +63,6 @@ Public Class Form1
         tipCbRubber.SetToolTip(cbRubber, "Radieren")
         tipBtnSave.SetToolTip(btnSaveImage, "Speichern und beenden")
 
-        ' Placeholder so ExchangePicSource can always dispose the previous BackgroundImage without
-        ' a null check.
-        DisplayControl.BackgroundImage = New Bitmap(1, 1)
         ExchangePicSource(ImagePath)
 
         ' The designer value is 5, so this change raises ValueChanged and applies the zoom.
@@ -78,11 +79,11 @@ Public Class Form1
         '*Einlesen in MyBmp:
         Dim fileToUse As String = IO.Path.GetFileName(path)
         Try
-            Dim fs = New System.IO.FileStream(path, IO.FileMode.Open)
-            Dim bild2 As Image
-            bild2 = Image.FromStream(fs)
-            fs.Close()
-            my_bmp = New Bitmap(bild2)
+            Using fs = New System.IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
+                Using bild2 As Image = Image.FromStream(fs)
+                    my_bmp = New Bitmap(bild2)
+                End Using
+            End Using
 
 
         Catch ex As Exception
@@ -320,8 +321,8 @@ Public Class Form1
             ' resolution.
             imgScale = ScaleImage(img, DisplayControl.Width, DisplayControl.Height)
 
-            ' Only the listed spellings of each extension match. Anything else, including ".jpeg"
-            ' or ".tif", is written as JPEG data under the original name.
+            ' Only the listed spellings of each extension match. Anything else, including ".jpeg",
+            ' is written as JPEG data under the original name.
             If FileExtension = ".Jpg" OrElse FileExtension = ".jpg" OrElse FileExtension = ".JPG" OrElse FileExtension = ".Jpeg" Then
 
                 imgScale.Save(ImagePath, ImageFormat.Jpeg)
@@ -338,11 +339,11 @@ Public Class Form1
 
                 imgScale.Save(ImagePath, ImageFormat.Gif)
 
-            ElseIf FileExtension = ".icon" OrElse FileExtension = ".ICON" OrElse FileExtension = ".Icon" Then
+            ElseIf FileExtension = ".icon" OrElse FileExtension = ".ICON" OrElse FileExtension = ".Icon" OrElse FileExtension = ".ico" OrElse FileExtension = ".ICO" OrElse FileExtension = ".Ico" Then
 
                 imgScale.Save(ImagePath, ImageFormat.Icon)
 
-            ElseIf FileExtension = ".Tiff" OrElse FileExtension = ".tiff" OrElse FileExtension = ".TIFF" Then
+            ElseIf FileExtension = ".Tiff" OrElse FileExtension = ".tiff" OrElse FileExtension = ".TIFF" OrElse FileExtension = ".tif" OrElse FileExtension = ".TIF" OrElse FileExtension = ".Tif" Then
 
                 imgScale.Save(ImagePath, ImageFormat.Tiff)
 
@@ -353,17 +354,18 @@ Public Class Form1
 
         Else
 
-            SaveImage_WithCanvasImg()
+            If Not SaveImage_WithCanvasImg() Then Exit Sub
 
         End If
 
-        ' The form closes after either branch, even when the canvas save reported an error.
+        ' The form closes after either branch, unless the canvas save reported an error.
         Me.Close()
 
     End Sub
 
-    Sub SaveImage_WithCanvasImg()
+    Function SaveImage_WithCanvasImg() As Boolean
         Dim pathName As String = Path.GetTempPath() & "Canvas.bmp"
+        Dim bmpCanvas As Bitmap = Nothing
 
         Try
             Dim garyWpf As Transform = Ink1.LayoutTransform
@@ -378,7 +380,7 @@ Public Class Form1
             rtb.Render(Ink1)
 
             Using filStream As Stream = New FileStream(pathName, FileMode.Create)
-                Dim encoder As New GifBitmapEncoder()
+                Dim encoder As New PngBitmapEncoder()
                 encoder.Frames.Add(BitmapFrame.Create(rtb))
                 encoder.Save(filStream)
             End Using
@@ -386,7 +388,7 @@ Public Class Form1
             ' Puts back the zoom transform that ApplyZoom set.
             Ink1.LayoutTransform = garyWpf
 
-            Dim bmpCanvas As Bitmap = New Bitmap(pathName)
+            bmpCanvas = New Bitmap(pathName)
 
             Dim bmpBackground As Bitmap = New Bitmap(DisplayControl.Width, DisplayControl.Height)
             Dim backgroundTmp As Bitmap = ResizeBitmap(DisplayControl.BackgroundImage, New System.Drawing.Size(DisplayControl.Width, DisplayControl.Height))
@@ -415,11 +417,11 @@ Public Class Form1
 
                 bmpBackground.Save(ImagePath, ImageFormat.Gif)
 
-            ElseIf FileExtension = ".icon" OrElse FileExtension = ".ICON" OrElse FileExtension = ".Icon" Then
+            ElseIf FileExtension = ".icon" OrElse FileExtension = ".ICON" OrElse FileExtension = ".Icon" OrElse FileExtension = ".ico" OrElse FileExtension = ".ICO" OrElse FileExtension = ".Ico" Then
 
                 bmpBackground.Save(ImagePath, ImageFormat.Icon)
 
-            ElseIf FileExtension = ".Tiff" OrElse FileExtension = ".tiff" OrElse FileExtension = ".TIFF" Then
+            ElseIf FileExtension = ".Tiff" OrElse FileExtension = ".tiff" OrElse FileExtension = ".TIFF" OrElse FileExtension = ".tif" OrElse FileExtension = ".TIF" OrElse FileExtension = ".Tif" Then
 
                 bmpBackground.Save(ImagePath, ImageFormat.Tiff)
 
@@ -432,15 +434,20 @@ Public Class Form1
 
             '*END
             bmpCanvas.Dispose()
+            bmpBackground.Dispose()
+            backgroundTmp.Dispose()
             ' bmpCanvas must be disposed first, because a Bitmap loaded from a path keeps that
             ' file locked until disposal.
             System.IO.File.Delete(pathName)
+            Return True
 
         Catch ex As Exception
+            If bmpCanvas IsNot Nothing Then bmpCanvas.Dispose()
             MsgBox(ex.ToString())
+            Return False
         End Try
 
-    End Sub
+    End Function
 
     Private Sub btnGreater_Click(sender As System.Object, e As System.EventArgs) Handles btnGreater.Click
         ' Steps by 5 and leaves the value unchanged near a limit instead of clamping it. At 198,

@@ -11,7 +11,7 @@ Partial Public Class Ink
   Private Sub MeinInk_ActiveEditingModeChanged(sender As Object, e As RoutedEventArgs) Handles MeinInk.ActiveEditingModeChanged
     ' Erasing by stroke shows the standard cursor; every other mode goes back to the custom
     ' cursor.
-    If Me.MeinInk.EditingMode = InkCanvasEditingMode.EraseByStroke Then
+    If Me.MeinInk.ActiveEditingMode = InkCanvasEditingMode.EraseByStroke Then
       Me.MeinInk.UseCustomCursor = False
     Else
       Me.MeinInk.UseCustomCursor = True
