@@ -39,7 +39,7 @@ Public Class Form1
             Next
         End If
 
-        ' Placeholder so ExchangePicSource and frmPictureViewer_Disposed can always dispose the
+        ' Placeholder so ExchangePicSource and Form1_Disposed can always dispose the
         ' BackgroundImage without a null check, even when the form closes below.
         DisplayControl.BackgroundImage = New Bitmap(1, 1)
 
@@ -119,7 +119,7 @@ Public Class Form1
     Private Sub ApplyZoom()  '* PictureBox size and Zoom match
         Dim strErr As String = ""
         Dim sz As Size '*Picture size in pix
-        Dim zOld As Double = GetZoom()
+        Dim zNew As Double = GetZoom()
         Dim sc As ScaleTransform
 
         ' Holds the last zoom that was actually applied, kept between calls and starting at 1.
@@ -127,7 +127,7 @@ Public Class Form1
         ' passes 1.5.
         Static zLast As Double = 1
 
-        sz = Mult(DisplayControl.BackgroundImage.Size, zOld).ToSize
+        sz = Mult(DisplayControl.BackgroundImage.Size, zNew).ToSize
 
 
         ' CLng keeps the pixel product from overflowing Integer. Sizes of 160,000,000 pixels or
@@ -137,7 +137,7 @@ Public Class Form1
             DisplayControl.Size = sz
 
             If (ElementHost1.Visible) Then
-                sc = New ScaleTransform(zOld, zOld)
+                sc = New ScaleTransform(zNew, zNew)
 
                 ElementHost1.Top = DisplayControl.Top
                 ElementHost1.Left = DisplayControl.Left
@@ -152,12 +152,12 @@ Public Class Form1
                 Ink1.LayoutTransform = sc
             End If
 
-            KeepMiddle(zOld / zLast)
+            KeepMiddle(zNew / zLast)
 
 
-            lbZoom.Text = zOld.ToString("0.0000")
+            lbZoom.Text = zNew.ToString("0.0000")
 
-            zLast = zOld
+            zLast = zNew
 
         Else
             strErr = "Zoom zu groß!"
@@ -185,7 +185,7 @@ Public Class Form1
         ScrollContainer.AutoScrollPosition = New Point(rel) - ctr
     End Sub
 
-    Private Sub frmPictureViewer_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub Form1_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         With DisplayControl
 
             .BackgroundImage.Dispose()
@@ -193,7 +193,7 @@ Public Class Form1
         End With
     End Sub
 
-    Private Sub pnlScroll_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ScrollContainer.SizeChanged
+    Private Sub ScrollContainer_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ScrollContainer.SizeChanged
 
     End Sub
 
@@ -368,7 +368,7 @@ Public Class Form1
         Dim bmpCanvas As Bitmap = Nothing
 
         Try
-            Dim garyWpf As Transform = Ink1.LayoutTransform
+            Dim savedTransform As Transform = Ink1.LayoutTransform
 
             Dim size As New System.Windows.Size(DisplayControl.Width, DisplayControl.Height)
             ' Measure and Arrange force layout so the canvas renders at the display size.
@@ -386,7 +386,7 @@ Public Class Form1
             End Using
 
             ' Puts back the zoom transform that ApplyZoom set.
-            Ink1.LayoutTransform = garyWpf
+            Ink1.LayoutTransform = savedTransform
 
             bmpCanvas = New Bitmap(pathName)
 
