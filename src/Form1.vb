@@ -206,7 +206,7 @@ Public Class Form1
         With Me
 
             '*Inner offset between point clicked and actual upper left corner (when view is translated):
-            ._GrabOffs = New SizeF(Container2Display(CType(MouseLocation, PointF))) + New Size(.ScrollContainer.AutoScrollPosition)
+            ._GrabOffs = New SizeF(Container2Display(MouseLocation())) + New Size(.ScrollContainer.AutoScrollPosition)
 
         End With
 
@@ -219,7 +219,7 @@ Public Class Form1
             With ScrollContainer
                 '*While dragging
                 .AutoScrollPosition = _
-                    Point.Round(Container2Display(CType(MouseLocation, PointF)) - _GrabOffs)
+                    Point.Round(Container2Display(MouseLocation()) - _GrabOffs)
 
             End With
 
@@ -234,10 +234,8 @@ Public Class Form1
 
     Private Sub trkZoom_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trkZoom.ValueChanged
         ApplyZoom()
-        Dim tmpZoom As Double
-        tmpZoom = GetZoom()
 
-        lblZoom.Text = (tmpZoom * 100).ToString("0.00")
+        lblZoom.Text = (GetZoom() * 100).ToString("0.00")
 
     End Sub
 
@@ -316,10 +314,9 @@ Public Class Form1
         Dim imgScale As Image
 
         If ElementHost1.Visible = False Then
-            Dim img As Image = DisplayControl.BackgroundImage
             ' Without paint mode, the output takes the displayed size, so the zoom sets the saved
             ' resolution.
-            imgScale = ScaleImage(img, DisplayControl.Width, DisplayControl.Height)
+            imgScale = ScaleImage(DisplayControl.BackgroundImage, DisplayControl.Width, DisplayControl.Height)
 
             ' Only the listed spellings of each extension match. Anything else, including ".jpeg",
             ' is written as JPEG data under the original name.
@@ -516,7 +513,7 @@ Public Class Form1
         Dim tmpStr As String
         tmpStr = InputBox("Bestimmen Sie denn Zoom in Prozent", "Zoom", lblZoom.Text)
         If IsNumeric(tmpStr) Then
-            If (CDbl(tmpStr) >= 5 And CDbl(tmpStr) <= 200) = True Then
+            If (CDbl(tmpStr) >= trkZoom.Minimum And CDbl(tmpStr) <= trkZoom.Maximum) = True Then
                 ' Accepts the same 5 to 200 range as trkZoom. Assigning the Double to the Integer
                 ' Value rounds half to even, so 12.5 becomes 12.
                 trkZoom.Value = CDbl(tmpStr)
